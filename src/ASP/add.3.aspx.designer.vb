@@ -6,14 +6,6 @@ Namespace ASP
 Partial Public Class admin_useraccountpolicies_add_aspx
     Inherits Global.admin_useraccountpolicies_add
 
-    '''<summary>
-    '''HostsNavTreeNodeLimit control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents HostsNavTreeNodeLimit As Global.System.Web.UI.WebControls.TextBox
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control155() As RadComboBoxItem

@@ -75,7 +75,7 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 ' The first argument to Invoke is Nothing because the helper methods are shared
                 ' (static), so there is no instance.
