@@ -4,7 +4,6 @@
 Public Enum RadComboBoxSort
     None
     Ascending
-    Descending
 End Enum
 
 Public Class RadComboBoxSelectedIndexChangedEventArgs
@@ -36,8 +35,27 @@ Public Class RadComboBoxItemCollection
 
 End Class
 
-Public Class RadComboBox
+''' <summary>A control that keeps its selected index in view state: -1 while none was chosen.</summary>
+Public MustInherit Class SelectingControl
     Inherits WebControl
+
+    Protected Sub New(ByVal tag As HtmlTextWriterTag)
+        MyBase.New(tag)
+    End Sub
+
+    Public Property SelectedIndex As Integer
+        Get
+            Return If(ViewState("SelectedIndex"), -1)
+        End Get
+        Set(ByVal value As Integer)
+            ViewState("SelectedIndex") = value
+        End Set
+    End Property
+
+End Class
+
+Public Class RadComboBox
+    Inherits SelectingControl
     Implements IPostBackDataHandler
 
     Public Event SelectedIndexChanged(ByVal sender As Object, ByVal e As RadComboBoxSelectedIndexChangedEventArgs)
@@ -53,16 +71,6 @@ Public Class RadComboBox
         MyBase.New(HtmlTextWriterTag.Select)
     End Sub
 
-    ''' <summary>The selected item, -1 while none was chosen (the first selectable item shows).</summary>
-    Public Property SelectedIndex As Integer
-        Get
-            Return If(ViewState("SelectedIndex"), -1)
-        End Get
-        Set(ByVal value As Integer)
-            ViewState("SelectedIndex") = value
-        End Set
-    End Property
-
     Public ReadOnly Property SelectedValue As String
         Get
             Dim index = ShownIndex()
@@ -71,13 +79,7 @@ Public Class RadComboBox
     End Property
 
     Public Sub SortItems()
-        If Sort = RadComboBoxSort.None Then Return
-        Items.Sort()
-        If Sort = RadComboBoxSort.Descending Then
-            Dim reversed = Items.Reverse().ToList()
-            Items.Clear()
-            reversed.ForEach(AddressOf Items.Add)
-        End If
+        If Sort = RadComboBoxSort.Ascending Then Items.Sort()
     End Sub
 
     Private Function Selectable(ByVal item As RadComboBoxItem) As Boolean

@@ -18,7 +18,7 @@ Public Class RadTabCollection
 End Class
 
 Public Class RadTabStrip
-    Inherits WebControl
+    Inherits SelectingControl
     Implements IPostBackEventHandler
 
     Public ReadOnly Property Tabs As New RadTabCollection
@@ -30,15 +30,6 @@ Public Class RadTabStrip
     Public Sub New()
         MyBase.New(HtmlTextWriterTag.Div)
     End Sub
-
-    Public Property SelectedIndex As Integer
-        Get
-            Return If(ViewState("SelectedIndex"), -1)
-        End Get
-        Set(ByVal value As Integer)
-            ViewState("SelectedIndex") = value
-        End Set
-    End Property
 
     Public Sub RaisePostBackEvent(ByVal eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
         SelectedIndex = CInt(eventArgument)
@@ -73,20 +64,11 @@ Public Class RadPageView
 End Class
 
 Public Class RadMultiPage
-    Inherits WebControl
+    Inherits SelectingControl
 
     Public Sub New()
         MyBase.New(HtmlTextWriterTag.Div)
     End Sub
-
-    Public Property SelectedIndex As Integer
-        Get
-            Return If(ViewState("SelectedIndex"), -1)
-        End Get
-        Set(ByVal value As Integer)
-            ViewState("SelectedIndex") = value
-        End Set
-    End Property
 
     Protected Overrides Sub RenderContents(ByVal writer As HtmlTextWriter)
         Dim views = Controls.OfType(Of RadPageView)().ToList()

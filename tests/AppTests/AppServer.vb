@@ -33,22 +33,22 @@ Public Class AppServer
             If DateTime.Now > deadline Or Server.HasExited Then Throw New TimeoutException("The program did not answer on " & BaseUrl)
             Threading.Thread.Sleep(500)
         Loop
-        Execute("INSERT INTO SecurityAdminRoles (UserID, Role) VALUES ('admin', 'PS User Account Policies'), ('plain', 'PS Other Role');
+        Query("INSERT INTO SecurityAdminRoles (UserID, Role) VALUES ('admin', 'PS User Account Policies'), ('plain', 'PS Other Role');
                  INSERT INTO PasswordListTemplates (PasswordList, Description, ImageFileName) VALUES ('Windows Servers', 'Servers template', ''), ('Network Devices', 'Switches', 'switch.png')")
     End Sub
 
-    Public Function Query(ByVal sql As String) As DataTable
+    ''' <summary>Runs SQL on the program's database, with its values as parameters @p0, @p1, ...</summary>
+    Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Dim table As New DataTable
         Using connection As New SqliteConnection("Data Source=" & DbPath), command As New SqliteCommand(sql, connection)
+            For i = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
             connection.Open()
             table.Load(command.ExecuteReader())
         End Using
         Return table
     End Function
-
-    Public Sub Execute(ByVal sql As String)
-        Query(sql)
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("kill", "-TERM " & Server.Id).WaitForExit()

@@ -13,7 +13,7 @@ Public Class PageTests
     End Sub
 
     Private Function PoliciesNamed(ByVal name As String) As DataTable
-        Return Server.Query("SELECT * FROM UserAccountPolicies WHERE PolicyName = '" & name & "'")
+        Return Server.Query("SELECT * FROM UserAccountPolicies WHERE PolicyName = @p0", name)
     End Function
 
     <Fact>
@@ -22,7 +22,7 @@ Public Class PageTests
         Assert.Equal(HttpStatusCode.OK, response.StatusCode)
         Assert.Contains(".BaseColor", Browser.Html)
         Assert.NotEmpty(Browser.Tag("form1"))
-        Assert.Equal(5, Regex.Matches(Browser.Tag("RadTabStrip1") & Browser.Html, "__doPostBack\(&#39;RadTabStrip1&#39;").Count)
+        Assert.Equal(5, Regex.Matches(Browser.Html, "__doPostBack\(&#39;RadTabStrip1&#39;").Count)
         Dim locales = Browser.Options("LocaleComboBox")
         Assert.Equal("Ignore", locales(0).Groups(2).Value)
         Assert.Contains(locales.Cast(Of Match)(), Function(item) item.Groups(1).Value.StartsWith("value=""en-US"""))
@@ -134,7 +134,7 @@ Public Class PageTests
         Next
         Assert.Equal("", row("BackgroundColor"))
         Assert.Equal(0L, row("Enabled"))
-        Assert.Equal("Network Devices", Server.Query("SELECT PasswordList FROM PasswordListTemplates WHERE PasswordListTemplateID = " & row("DefaultPasswordListTemplate")).Rows(0)(0))
+        Assert.Equal("Network Devices", Server.Query("SELECT PasswordList FROM PasswordListTemplates WHERE PasswordListTemplateID = @p0", row("DefaultPasswordListTemplate")).Rows(0)(0))
     End Sub
 
     <Fact>
