@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' The program started as the README says (start.sh) on a free loopback port with a fresh
 ''' database, which holds a security administrator "admin", a user "plain" without the role and

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Each job of the page, driven over HTTP against the running program.</summary>
 <Collection("App")>
 Public Class PageTests
