@@ -516,7 +516,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me)
-        __ctrl.Text = "ide all Password List & Folders"
+        __ctrl.Text = "Hide all Password List & Folders"
         __ctrl.Value = "True"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 25539, 79, False})
         Return __ctrl
