@@ -12,13 +12,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "ExpiryDate"
         item.Value = "ExpiryDate"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 53775
-        traceData(3) = 64
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 53775, 64, False})
         Return item
     End Function
 
@@ -47,21 +41,13 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "SortHomeFolderGrids"
         combo.Skin = "Metro"
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(300.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New System.Web.UI.WebControls.Unit(300.0R, System.Web.UI.WebControls.UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
         CType(combo, System.Web.UI.IAttributeAccessor).SetAttribute("style", "padding-top: 5px;")
         __BuildControl__control263(combo.Items)
-        Dim traceData(4) As Object
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 52806
-        traceData(3) = 1143
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 52806, 1143, False})
         Return combo
     End Function
 
@@ -73,13 +59,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
             "                        </table>" & vbCrLf &
             "                    </div>" & vbCrLf &
             "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 53949
-        traceData(3) = 154
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 53949, 154, True})
         Return literal
     End Function
 
@@ -134,13 +114,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         parser.AddParsedSubObject(sortHomeFolderGridsCombo)
         literal271 = __BuildControl__control271()
         parser.AddParsedSubObject(literal271)
-        Dim traceData(4) As Object
-        traceData(0) = pageView
-        traceData(1) = Nothing
-        traceData(2) = 43332
-        traceData(3) = 10793
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {pageView, Nothing, 43332, 10793, False})
         Return pageView
     End Function
 
@@ -151,13 +125,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
             vbCrLf &
             "                <!-- Beginning of Mobile Access Options Tab -->" & vbCrLf &
             "                ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 54125
-        traceData(3) = 147
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 54125, 147, True})
         Return literal
     End Function
 
@@ -182,13 +150,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
             "                                </td>" & vbCrLf &
             "                                <td>" & vbCrLf &
             "                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 54326
-        traceData(3) = 1116
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 54326, 1116, True})
         Return literal
     End Function
 
@@ -198,13 +160,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 55681
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 55681, 50, False})
         Return item
     End Function
 
@@ -214,13 +170,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Password List Search"
         item.Value = "L"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 55777
-        traceData(3) = 65
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 55777, 65, False})
         Return item
     End Function
 
@@ -230,13 +180,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Password Search"
         item.Value = "P"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 55888
-        traceData(3) = 60
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 55888, 60, False})
         Return item
     End Function
 
@@ -257,20 +201,12 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "MobileHomePage"
         combo.Skin = "Metro"
-        Dim size As System.Web.UI.WebControls.Unit = New System.Web.UI.WebControls.Unit(300.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New System.Web.UI.WebControls.Unit(300.0R, System.Web.UI.WebControls.UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New System.Web.UI.WebControls.Unit(220.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __BuildControl__control274(combo.Items)
-        Dim traceData(4) As Object
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 55442
-        traceData(3) = 616
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 55442, 616, False})
         Return combo
     End Function
 
@@ -287,13 +223,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
             "                                </td>" & vbCrLf &
             "                                <td class=""alternateRow"">" & vbCrLf &
             "                                    ")
-        Dim traceData(4) As Object
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 56058
-        traceData(3) = 702
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 56058, 702, True})
         Return literal
     End Function
 
@@ -303,13 +233,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57001
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57001, 50, False})
         Return item
     End Function
 
@@ -319,13 +243,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "10"
         item.Value = "10"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57097
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57097, 48, False})
         Return item
     End Function
 
@@ -335,13 +253,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "20"
         item.Value = "20"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57191
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57191, 48, False})
         Return item
     End Function
 
@@ -351,13 +263,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "30"
         item.Value = "30"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57285
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57285, 48, False})
         Return item
     End Function
 
@@ -367,13 +273,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "40"
         item.Value = "40"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57379
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57379, 48, False})
         Return item
     End Function
 
@@ -383,13 +283,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "50"
         item.Value = "50"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57473
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57473, 48, False})
         Return item
     End Function
 
@@ -399,13 +293,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "60"
         item.Value = "60"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57567
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57567, 48, False})
         Return item
     End Function
 
@@ -415,13 +303,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "70"
         item.Value = "70"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57661
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57661, 48, False})
         Return item
     End Function
 
@@ -431,13 +313,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "80"
         item.Value = "80"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57755
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57755, 48, False})
         Return item
     End Function
 
@@ -447,13 +323,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "90"
         item.Value = "90"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57849
-        traceData(3) = 48
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57849, 48, False})
         Return item
     End Function
 
@@ -463,13 +333,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "100"
         item.Value = "100"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 57943
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 57943, 50, False})
         Return item
     End Function
 
@@ -479,13 +343,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "110"
         item.Value = "110"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58039
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58039, 50, False})
         Return item
     End Function
 
@@ -495,13 +353,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "120"
         item.Value = "120"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58135
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58135, 50, False})
         Return item
     End Function
 
@@ -511,13 +363,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "130"
         item.Value = "130"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58231
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58231, 50, False})
         Return item
     End Function
 
@@ -527,13 +373,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "140"
         item.Value = "140"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58327
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58327, 50, False})
         Return item
     End Function
 
@@ -543,13 +383,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "150"
         item.Value = "150"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58423
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58423, 50, False})
         Return item
     End Function
 
@@ -559,13 +393,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "160"
         item.Value = "160"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58519
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58519, 50, False})
         Return item
     End Function
 
@@ -575,13 +403,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "170"
         item.Value = "170"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58615
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58615, 50, False})
         Return item
     End Function
 
@@ -591,13 +413,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "180"
         item.Value = "180"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58711
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58711, 50, False})
         Return item
     End Function
 
@@ -607,13 +423,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "190"
         item.Value = "190"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58807
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58807, 50, False})
         Return item
     End Function
 
@@ -623,13 +433,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "200"
         item.Value = "200"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58903
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58903, 50, False})
         Return item
     End Function
 
@@ -639,13 +443,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "210"
         item.Value = "210"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 58999
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 58999, 50, False})
         Return item
     End Function
 
@@ -655,13 +453,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "220"
         item.Value = "220"
-        Dim traceData(4) As Object
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 59095
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 59095, 50, False})
         Return item
     End Function
 End Class

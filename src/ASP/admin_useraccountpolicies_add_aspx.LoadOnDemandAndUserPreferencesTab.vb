@@ -13,13 +13,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "No"
         item.Value = "False"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 27583
-        traceData(3) = 51
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 27583, 51, False})
         Return item
     End Function
 
@@ -40,33 +34,19 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "PasswordsLoadOnDemand"
         combo.Skin = "Metro"
-        Dim size As Unit = New Unit(300.0, UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New Unit(300.0, UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New Unit(220.0, UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New Unit(220.0, UnitType.Pixel)
         Me.__BuildControl__control152(combo.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 27144
-        traceData(3) = 600
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 27144, 600, False})
         Return combo
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control156() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""text-align: center;"">A13</td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    <div class=""SettingDescription"">In the Hosts Navigation Tree, limit the number of displayed Nodes</div>" & vbCrLf & "                                    <i>Setting to 0 will show all Nodes, and if limiting the number of displayed Nodes, use the 'Search Hosts' feature</i>" & vbCrLf & "                                </td>" & vbCrLf & "                                <td>" & vbCrLf & "                                     ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 27744
-        traceData(3) = 633
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 27744, 633, True})
         Return literal
     End Function
 
@@ -76,30 +56,17 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Me.HostsNavTreeNodeLimit = textBox
         textBox.ApplyStyleSheetSkin(Me)
         textBox.ID = "HostsNavTreeNodeLimit"
-        Dim size As Unit = New Unit(296.0, UnitType.Pixel)
-        textBox.Width = size
+        textBox.Width = New Unit(296.0, UnitType.Pixel)
         textBox.AutoPostBack = True
         textBox.CausesValidation = False
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = textBox
-        traceData(1) = Nothing
-        traceData(2) = 28377
-        traceData(3) = 128
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {textBox, Nothing, 28377, 128, False})
         Return textBox
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control157() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""text-align: center;"">A14</td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    <div class=""SettingDescription"">In the Hosts Navigation Tree, Use Load On Demand Feature</div>" & vbCrLf & "                                    <i>This will faster loading and expanding of Nodes in the Hosts Navigation Tree if you have thousands of Folders and Host records</i>" & vbCrLf & "                                </td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 28505
-        traceData(3) = 638
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 28505, 638, True})
         Return literal
     End Function
 
@@ -109,13 +76,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 29385
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 29385, 50, False})
         Return item
     End Function
 
@@ -125,13 +86,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Yes"
         item.Value = "True"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 29481
-        traceData(3) = 51
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 29481, 51, False})
         Return item
     End Function
 
@@ -141,13 +96,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "No"
         item.Value = "False"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 29578
-        traceData(3) = 51
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 29578, 51, False})
         Return item
     End Function
 
@@ -168,33 +117,19 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "HostsLoadOnDemand"
         combo.Skin = "Metro"
-        Dim size As Unit = New Unit(300.0, UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New Unit(300.0, UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New Unit(220.0, UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New Unit(220.0, UnitType.Pixel)
         Me.__BuildControl__control158(combo.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 29143
-        traceData(3) = 596
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 29143, 596, False})
         Return combo
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control162() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    </div>" & vbCrLf & "                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 29739
-        traceData(3) = 154
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 29739, 154, True})
         Return literal
     End Function
 
@@ -289,39 +224,21 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         parser.AddParsedSubObject(hostsLoadOnDemandCombo)
         closingLiteral = Me.__BuildControl__control162()
         parser.AddParsedSubObject(closingLiteral)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = pageView
-        traceData(1) = Nothing
-        traceData(2) = 11326
-        traceData(3) = 18589
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {pageView, Nothing, 11326, 18589, False})
         Return pageView
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control163() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                <!-- End of User Preferences Tab -->" & vbCrLf & vbCrLf & "                <!-- Beginning of Password List Screen Options Tab -->" & vbCrLf & "                ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 29915
-        traceData(3) = 146
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 29915, 146, True})
         Return literal
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control164() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                    <div style=""padding: 15px;"">" & vbCrLf & "                        " & vbCrLf & "                         Each of the options below relate to the settings the users sees when they click on the 'Screen Options' button for the Password List pages.<br /><br />" & vbCrLf & vbCrLf & "                        <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"" style=""width: 100%;"">" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""width: 60px; text-align: center;"">Setting ID</td>" & vbCrLf & "                                <td style=""width: 440px;"">Setting</td>" & vbCrLf & "                                <td style=""width: 200px;"">Value</td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""text-align: center;"">B1</td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    <div class=""SettingDescription"">Show the 'Header' row on all Passwords Grids</div>" & vbCrLf & "                                    <i>This provides a name for each of the columns</i>" & vbCrLf & "                                </td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 30115
-        traceData(3) = 1132
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 30115, 1132, True})
         Return literal
     End Function
 
@@ -331,13 +248,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 31484
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 31484, 50, False})
         Return item
     End Function
 
@@ -347,13 +258,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "True"
         item.Value = "True"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 31580
-        traceData(3) = 52
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 31580, 52, False})
         Return item
     End Function
 
@@ -363,13 +268,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "False"
         item.Value = "False"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 31678
-        traceData(3) = 54
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 31678, 54, False})
         Return item
     End Function
 
@@ -390,33 +289,19 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "P_ShowHeader"
         combo.Skin = "Metro"
-        Dim size As Unit = New Unit(300.0, UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New Unit(300.0, UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New Unit(220.0, UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New Unit(220.0, UnitType.Pixel)
         Me.__BuildControl__control165(combo.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 31247
-        traceData(3) = 595
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 31247, 595, False})
         Return combo
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control169() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td class=""alternateRow"" style=""text-align: center;"">B2</td>" & vbCrLf & "                                <td class=""alternateRow"">" & vbCrLf & "                                    <div class=""SettingDescription"">Show the 'Filter' controls in the Header of the Passwords Grids</div>" & vbCrLf & "                                    <i>This allows the user to filter the contents of the Passwords Grids</i>" & vbCrLf & "                                </td>" & vbCrLf & "                                <td class=""alternateRow"">" & vbCrLf & "                                    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 31842
-        traceData(3) = 647
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 31842, 647, True})
         Return literal
     End Function
 
@@ -426,13 +311,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 32727
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 32727, 50, False})
         Return item
     End Function
 
@@ -442,13 +321,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "True"
         item.Value = "True"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 32823
-        traceData(3) = 52
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 32823, 52, False})
         Return item
     End Function
 
@@ -458,13 +331,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "False"
         item.Value = "False"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 32921
-        traceData(3) = 54
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 32921, 54, False})
         Return item
     End Function
 
@@ -485,33 +352,19 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "P_ShowFilters"
         combo.Skin = "Metro"
-        Dim size As Unit = New Unit(300.0, UnitType.Pixel)
-        combo.Width = size
+        combo.Width = New Unit(300.0, UnitType.Pixel)
         combo.AutoPostBack = True
         combo.CausesValidation = False
-        size = New Unit(220.0, UnitType.Pixel)
-        combo.MaxHeight = size
+        combo.MaxHeight = New Unit(220.0, UnitType.Pixel)
         Me.__BuildControl__control170(combo.Items)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = combo
-        traceData(1) = Nothing
-        traceData(2) = 32489
-        traceData(3) = 596
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 32489, 596, False})
         Return combo
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control174() As LiteralControl
         Dim literal As LiteralControl = New LiteralControl(vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                            <tr>" & vbCrLf & "                                <td style=""text-align: center;"">B3</td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    <div class=""SettingDescription"">Show the 'Header' row on all Recent Activity Grids</div>" & vbCrLf & "                                    <i>This provides a name for each of the columns</i>" & vbCrLf & "                                </td>" & vbCrLf & "                                <td>" & vbCrLf & "                                    ")
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 33085
-        traceData(3) = 549
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 33085, 549, True})
         Return literal
     End Function
 
@@ -521,13 +374,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "Ignore"
         item.Value = ""
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 33872
-        traceData(3) = 50
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 33872, 50, False})
         Return item
     End Function
 
@@ -537,13 +384,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "True"
         item.Value = "True"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 33968
-        traceData(3) = 52
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 33968, 52, False})
         Return item
     End Function
 
@@ -553,13 +394,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         item.ApplyStyleSheetSkin(Me)
         item.Text = "False"
         item.Value = "False"
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = item
-        traceData(1) = Nothing
-        traceData(2) = 34066
-        traceData(3) = 54
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {item, Nothing, 34066, 54, False})
         Return item
     End Function
 
