@@ -109,7 +109,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control74
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 
@@ -260,7 +260,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control7
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 
@@ -319,7 +319,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor
 
-        __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
+        __parser = __ctrl
 
         __parser.AddParsedSubObject(__ctrl1)
 

@@ -84,7 +84,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim literal237 As System.Web.UI.LiteralControl
         Dim statisticsGraphTypeCombo As Telerik.Web.UI.RadComboBox
         Dim literal243 As System.Web.UI.LiteralControl
-        Dim parser As System.Web.UI.IParserAccessor = CType(pageView, System.Web.UI.IParserAccessor)
+        Dim parser As System.Web.UI.IParserAccessor = pageView
         parser.AddParsedSubObject(literal230)
         dockSettingsTextBox = __BuildControlDockSettings()
         parser.AddParsedSubObject(dockSettingsTextBox)

@@ -11,7 +11,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control303() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -32,7 +32,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control304() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -53,7 +53,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control305() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -74,7 +74,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control306() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
@@ -95,7 +95,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control307() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl.ApplyStyleSheetSkin(Me)
 
@@ -116,7 +116,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control308() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -137,7 +137,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control309() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -158,7 +158,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control310() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -179,7 +179,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control311() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
@@ -200,7 +200,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control312() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl.ApplyStyleSheetSkin(Me)
 
@@ -221,7 +221,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control313() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -242,7 +242,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control314() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -263,7 +263,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control315() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -284,7 +284,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control316() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
@@ -305,7 +305,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control317() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl.ApplyStyleSheetSkin(Me)
 
@@ -326,7 +326,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control318() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -347,7 +347,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control319() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -368,7 +368,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control320() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -389,7 +389,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control321() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
@@ -410,7 +410,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control322() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl.ApplyStyleSheetSkin(Me)
 
@@ -431,7 +431,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control323() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -452,7 +452,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control324() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -473,7 +473,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control325() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -494,7 +494,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control326() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
@@ -515,7 +515,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control327() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl.ApplyStyleSheetSkin(Me)
 
@@ -536,7 +536,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control328() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl4 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl4 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl4 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl4.ApplyStyleSheetSkin(Me)
 
@@ -557,7 +557,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control329() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl3 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl3 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl3 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl3.ApplyStyleSheetSkin(Me)
 
@@ -578,7 +578,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control330() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl2 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl2 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl2 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl2.ApplyStyleSheetSkin(Me)
 
@@ -865,7 +865,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlMobileMaxRecords() As Global.Telerik.Web.UI.RadComboBox
         Dim ctrl As Global.Telerik.Web.UI.RadComboBox
-        ctrl = CType(New Global.Telerik.Web.UI.RadComboBox, Global.Telerik.Web.UI.RadComboBox)
+        ctrl = New Global.Telerik.Web.UI.RadComboBox
 
         Me.MobileMaxRecords = ctrl
 
@@ -894,7 +894,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control331() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = CType(New Global.System.Web.UI.LiteralControl, Global.System.Web.UI.LiteralControl)
+        ctrl = New Global.System.Web.UI.LiteralControl
 
         ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -917,7 +917,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlRadPageView4() As Global.Telerik.Web.UI.RadPageView
         Dim ctrl As Global.Telerik.Web.UI.RadPageView
-        ctrl = CType(New Global.Telerik.Web.UI.RadPageView, Global.Telerik.Web.UI.RadPageView)
+        ctrl = New Global.Telerik.Web.UI.RadPageView
 
         Me.RadPageView4 = ctrl
 
@@ -928,26 +928,26 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim ctrl55 As Global.System.Web.UI.LiteralControl
         ctrl55 = Me.__BuildControl__control273
 
-        Dim parser1 As Global.System.Web.UI.IParserAccessor
-        parser1 = CType(ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor
+        parser = ctrl
 
-        parser1.AddParsedSubObject(ctrl55)
+        parser.AddParsedSubObject(ctrl55)
 
         Dim ctrl56 As Global.Telerik.Web.UI.RadComboBox
         ctrl56 = Me.__BuildControlMobileHomePage
-        parser1.AddParsedSubObject(ctrl56)
+        parser.AddParsedSubObject(ctrl56)
 
         Dim ctrl57 As Global.System.Web.UI.LiteralControl
         ctrl57 = Me.__BuildControl__control278
-        parser1.AddParsedSubObject(ctrl57)
+        parser.AddParsedSubObject(ctrl57)
 
         Dim ctrl58 As Global.Telerik.Web.UI.RadComboBox
         ctrl58 = Me.__BuildControlMobileMaxRecords
-        parser1.AddParsedSubObject(ctrl58)
+        parser.AddParsedSubObject(ctrl58)
 
         Dim ctrl59 As Global.System.Web.UI.LiteralControl
         ctrl59 = Me.__BuildControl__control331
-        parser1.AddParsedSubObject(ctrl59)
+        parser.AddParsedSubObject(ctrl59)
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 54272, 7847, False})
 
@@ -963,7 +963,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control332() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = CType(New Global.System.Web.UI.LiteralControl, Global.System.Web.UI.LiteralControl)
+        ctrl = New Global.System.Web.UI.LiteralControl
 
         ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                <!-- End of Mobile Access Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -985,7 +985,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control333() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
-        ctrl = CType(New Global.System.Web.UI.LiteralControl, Global.System.Web.UI.LiteralControl)
+        ctrl = New Global.System.Web.UI.LiteralControl
 
         ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "                    <div style=""padding: 15px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -1020,7 +1020,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControl__control335() As Global.Telerik.Web.UI.RadComboBoxItem
         Dim ctrl1 As Global.Telerik.Web.UI.RadComboBoxItem
-        ctrl1 = CType(New Global.Telerik.Web.UI.RadComboBoxItem, Global.Telerik.Web.UI.RadComboBoxItem)
+        ctrl1 = New Global.Telerik.Web.UI.RadComboBoxItem
 
         ctrl1.ApplyStyleSheetSkin(Me)
 
