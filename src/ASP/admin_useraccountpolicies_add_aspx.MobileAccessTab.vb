@@ -896,11 +896,11 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+            "                        </table>" & vbCrLf & _
+            "                    </div>" & vbCrLf & _
             "                "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 61943, 154, True})
@@ -965,10 +965,10 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                <!-- End of Mobile Access Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                <!-- Beginning of Password List Options Tab -->" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                <!-- End of Mobile Access Options Tab -->" & vbCrLf & _
+            vbCrLf & _
+            "                <!-- Beginning of Password List Options Tab -->" & vbCrLf & _
             "                "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 62119, 144, True})
@@ -987,23 +987,23 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim ctrl As Global.System.Web.UI.LiteralControl
         ctrl = New Global.System.Web.UI.LiteralControl
 
-        ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                    <div style=""padding: 15px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                         Each of the options below relate to settings which relate to the creation of new Password Lists.<br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                         <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"" style=""width: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td style=""width: 60px; text-align: center;"">Setting ID</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td style=""width: 440px;"">Setting</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td style=""width: 200px;"">Value</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td style=""text-align: center;"">E1</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <div class=""SettingDescription"">When creating new Shared Password Lists, base the settings on the following Template's settings</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                    <i></i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ctrl.Text = vbCrLf & _
+            "                    <div style=""padding: 15px;"">" & vbCrLf & _
+            "                         Each of the options below relate to settings which relate to the creation of new Password Lists.<br /><br />" & vbCrLf & _
+            vbCrLf & _
+            "                         <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"" style=""width: 100%;"">" & vbCrLf & _
+            "                            <tr>" & vbCrLf & _
+            "                                <td style=""width: 60px; text-align: center;"">Setting ID</td>" & vbCrLf & _
+            "                                <td style=""width: 440px;"">Setting</td>" & vbCrLf & _
+            "                                <td style=""width: 200px;"">Value</td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+            "                            <tr>" & vbCrLf & _
+            "                                <td style=""text-align: center;"">E1</td>" & vbCrLf & _
+            "                                <td>" & vbCrLf & _
+            "                                    <div class=""SettingDescription"">When creating new Shared Password Lists, base the settings on the following Template's settings</div>" & vbCrLf & _
+            "                                    <i></i>" & vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                                <td>" & vbCrLf & _
             "                                    "
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 62317, 1071, True})

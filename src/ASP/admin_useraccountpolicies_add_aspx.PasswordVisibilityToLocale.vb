@@ -35,18 +35,18 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         ' Static markup that closes the PasswordVisibility cell and row, then opens row A2 up to
         ' the cell holding its combo box. It ends inside an open cell, which the next literal
         ' closes with its leading </td>. The CR LF pairs and indentation are emitted as written.
-        Dim _control As New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"" style=""text-align: center;"">A2</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Dim _control As New System.Web.UI.LiteralControl(vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+             "                            <tr>" & vbCrLf & _
+             "                                <td class=""alternateRow"" style=""text-align: center;"">A2</td>" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    <div class=""SettingDescription"">Generate New Password When A" & _
-             "dding a New Record</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "dding a New Record</div>" & vbCrLf & _
              "                                    <i>Will auto generate a new password value when addin" & _
-             "g records, based on current Password Generator options</i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "g records, based on current Password Generator options</i>" & vbCrLf & _
+             "                                </td>" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    ")
         Me.__PageInspector_SetTraceData(_control, Nothing, 13091, 668, True)
         Return _control
@@ -130,18 +130,18 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     Private Function __BuildControl__control100() As System.Web.UI.LiteralControl
         ' Markup closing row A2 and opening row A3 up to its value cell. Like the other literals,
         ' it ends inside an open cell.
-        Dim _control As New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td style=""text-align: center;"">A3</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Dim _control As New System.Web.UI.LiteralControl(vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+             "                            <tr>" & vbCrLf & _
+             "                                <td style=""text-align: center;"">A3</td>" & vbCrLf & _
+             "                                <td>" & vbCrLf & _
              "                                    <div cla" & _
              "ss=""SettingDescription"">Enable Search Criteria Stickiness Across Password Screens</" & _
-             "div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                    <i>The value you type in a search box will persist across multiple password screens until you clear it</i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "div>" & vbCrLf & _
+             "                                    <i>The value you type in a search box will persist across multiple password screens until you clear it</i>" & vbCrLf & _
+             "                                </td>" & vbCrLf & _
+             "                                <td>" & vbCrLf & _
              "                                    ")
         Me.__PageInspector_SetTraceData(_control, Nothing, 14363, 611, True)
         Return _control
@@ -217,18 +217,18 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control105() As System.Web.UI.LiteralControl
         ' Markup closing row A3 and opening row A4 up to the cell that holds ShowActionsToolbar.
-        Dim _control As New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Dim _control As New System.Web.UI.LiteralControl(vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+             "                            <tr>" & vbCrLf & _
              "                                <td class=""alternateRow"" style=""text-align: center;"">A4</td" & _
-             ">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             ">" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    <div class=""SettingDescription"">Show the 'Actions' toolbar" & _
-             " on the Passwords pages at the</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                    <i>This is buttons and dropdown lists visible at the bottom of the Passwords Grids by default</i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             " on the Passwords pages at the</div>" & vbCrLf & _
+             "                                    <i>This is buttons and dropdown lists visible at the bottom of the Passwords Grids by default</i>" & vbCrLf & _
+             "                                </td>" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    ")
         Me.__PageInspector_SetTraceData(_control, Nothing, 15579, 664, True)
         Return _control
@@ -321,18 +321,18 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control111() As System.Web.UI.LiteralControl
         ' Markup closing row A4 and opening row A5 up to the locale cell.
-        Dim _control As New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"" style=""text-align: center;"">A5</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Dim _control As New System.Web.UI.LiteralControl(vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+             "                            <tr>" & vbCrLf & _
+             "                                <td class=""alternateRow"" style=""text-align: center;"">A5</td>" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    <div class=""SettingDescription"">Locale (Date Format)<" & _
-             "/div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "/div>" & vbCrLf & _
              "                                    <i>The Locale is applicable when displaying, exportin" & _
-             "g and importing Passwords</i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "g and importing Passwords</i>" & vbCrLf & _
+             "                                </td>" & vbCrLf & _
+             "                                <td class=""alternateRow"">" & vbCrLf & _
              "                                    ")
         Me.__PageInspector_SetTraceData(_control, Nothing, 16940, 613, True)
         Return _control
@@ -358,19 +358,19 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControl__control112() As System.Web.UI.LiteralControl
         ' Markup closing row A5 and opening row A6 up to the authentication cell.
-        Dim _control As New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-            "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                            <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td style=""text-align: center;"">A6</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Dim _control As New System.Web.UI.LiteralControl(vbCrLf & _
+            "                                </td>" & vbCrLf & _
+            "                            </tr>" & vbCrLf & _
+             "                            <tr>" & vbCrLf & _
+             "                                <td style=""text-align: center;"">A6</td>" & vbCrLf & _
+             "                                <td>" & vbCrLf & _
              "                                    <div clas" & _
              "s=""SettingDescription"">Specify which Authentication option will apply to the user'" & _
-             "s account</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "s account</div>" & vbCrLf & _
              "                                    <i>This applies when the user authenticate to Password" & _
-             "state itself - not to any Password Lists</i>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-             "                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+             "state itself - not to any Password Lists</i>" & vbCrLf & _
+             "                                </td>" & vbCrLf & _
+             "                                <td>" & vbCrLf & _
              "                                    ")
         Me.__PageInspector_SetTraceData(_control, Nothing, 17873, 614, True)
         Return _control
