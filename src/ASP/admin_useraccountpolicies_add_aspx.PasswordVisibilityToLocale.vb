@@ -58,8 +58,8 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim _control As New Telerik.Web.UI.RadComboBoxItem()
         _control.ApplyStyleSheetSkin(Me)
         _control.Text = "Ignore"
-        ' Ignore carries an empty Value, which no other item on the page uses, so it never
-        ' collides with True, False or any numeric code.
+        ' Ignore carries an empty Value, so it never collides with True, False or any numeric
+        ' code.
         _control.Value = ""
         Me.__PageInspector_SetTraceData(_control, Nothing, 14005, 50, False)
         Return _control
@@ -179,8 +179,7 @@ Partial Public Class admin_useraccountpolicies_add_aspx
     End Function
 
     ''' <summary>
-    ''' Item order for EnableSearchStickiness: Ignore, True, False, the same as the other Yes/No
-    ''' lists.
+    ''' Item order for EnableSearchStickiness: Ignore, True, False.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Private Sub __BuildControl__control101(ByVal __ctrl As Telerik.Web.UI.RadComboBoxItemCollection)
@@ -405,9 +404,8 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim _control As New Telerik.Web.UI.RadComboBoxItem()
         _control.ApplyStyleSheetSkin(Me)
         _control.Text = "Passthrough AD Authentication"
-        ' Authentication values are codes, not positions. They run -1, 0, 1, 2, 3, 4, 9, 11, 13,
-        ' 15, 17, 20 with gaps, so match on Value. Reordering or inserting items must leave
-        ' existing codes unchanged.
+        ' Authentication values are codes, not positions, so match on Value. Reordering or
+        ' inserting items must leave existing codes unchanged.
         _control.Value = "0"
         Me.__PageInspector_SetTraceData(_control, Nothing, 18963, 74, False)
         Return _control
@@ -511,7 +509,6 @@ Partial Public Class admin_useraccountpolicies_add_aspx
         Dim _control As New Telerik.Web.UI.RadComboBoxItem()
         _control.ApplyStyleSheetSkin(Me)
         _control.Text = "Manual AD and RADIUS Authentication"
-        ' The last item in this list has the highest code, 20.
         _control.Value = "20"
         Me.__PageInspector_SetTraceData(_control, Nothing, 20224, 81, False)
         Return _control

@@ -349,8 +349,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode>
         Private Function __BuildControl__control22() As Telerik.Web.UI.AjaxSetting
             Dim setting As New Telerik.Web.UI.AjaxSetting()
-            ' The locale combo box updates only itself, so other text on the page keeps its old
-            ' locale until a full postback.
+            ' The locale combo box refreshes only itself.
             setting.AjaxControlID = "LocaleComboBox"
             __BuildControl__control23(setting.UpdatedControls)
             Return setting
